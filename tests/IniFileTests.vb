@@ -1,0 +1,14 @@
+Public Class IniFileTests
+    <Fact>
+    Public Sub WriteIniReplacesOrAddsTheKeyAndKeepsOtherLines()
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim file As String = IO.Path.Combine(folder, "Launcher.ini")
+        writeIni(folder, "Settings", "keybinds", "a.cfg")
+        Assert.Equal({"[Settings]", "keybinds=a.cfg"}, IO.File.ReadAllLines(file))
+        IO.File.WriteAllLines(file, {"; note", "[settings]", "Keybinds = old.cfg", "fcpath=C:\game", "", "[Other]", "keybinds=x"})
+        writeIni(folder, "Settings", "keybinds", "new.cfg")
+        writeIni(folder, "Settings", "commandline", "SProfile_load new.cfg")
+        writeIni(folder, "Extra", "flag", "1.4")
+        Assert.Equal({"; note", "[settings]", "keybinds=new.cfg", "fcpath=C:\game", "commandline=SProfile_load new.cfg", "", "[Other]", "keybinds=x", "[Extra]", "flag=1.4"}, IO.File.ReadAllLines(file))
+    End Sub
+End Class
