@@ -52,10 +52,8 @@ Public Class Form4
                     ' being read as a new split.
                     If InStr(1, textLine, delb(0), CompareMethod.Binary) > 0 And inSubsect = 0 Then
                         textLine = objStreamReader.ReadLine()
-                        If InStr(1, textLine, delb(1), CompareMethod.Binary) > 0 Then
-                            txtini = txtini + textLine + ChrW(13) + ChrW(10)
-                            inSubsect = 1
-                        End If
+                        txtini = txtini + textLine + ChrW(13) + ChrW(10)
+                        If InStr(1, textLine, delb(1), CompareMethod.Binary) > 0 Then inSubsect = 1
                     End If
                 End While
                 objStreamReader.Close()

@@ -1,19 +1,15 @@
 Imports Launcher.My
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class MainWindowTests
+    Inherits ProgramTest
+
     <Fact>
-    Public Sub MenuShowsSettingsAndOpensEditor()
-        fcpath = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
-        keybinds = "keybinds.cfg"
-        fccommand = "SProfile_load keybinds.cfg"
-        MyProject.Forms.Form1.Show()
-        Assert.Equal(fccommand, MyProject.Forms.Form1.ToolStripTextBox4.Text)
-        Assert.Equal(keybinds, MyProject.Forms.Form1.ToolStripTextBox5.Text)
-        MyProject.Forms.Form1.EditKeybindsToolStripMenuItem.PerformClick()
+    Public Sub StartShowsStoredSettingsAndMenuOpensEditor()
+        Dim main As Form1 = StartProgram("[Settings]", "fcpath=" + game, "keybinds=my.cfg")
+        Assert.Equal("my.cfg", main.ToolStripTextBox5.Text)
+        Assert.Equal("SProfile_load keybinds.cfg", main.ToolStripTextBox4.Text)
+        main.EditKeybindsToolStripMenuItem.PerformClick()
         Assert.True(MyProject.Forms.Form4.Visible)
-        MyProject.Forms.Form4.Close()
-        MyProject.Forms.Form1.Close()
+        Assert.Equal(game + "\my.cfg", MyProject.Forms.Form4.TextBox2.Text)
     End Sub
 End Class
