@@ -6,12 +6,9 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' What the editor's Save stored replaces the defaults; a key the ini lacks keeps its default.
-        Dim value As String = readIni(mydir, "Settings", "fcpath")
-        If value <> "" Then fcpath = value
-        value = readIni(mydir, "Settings", "keybinds")
-        If value <> "" Then keybinds = value
-        value = readIni(mydir, "Settings", "commandline")
-        If value <> "" Then fccommand = value
+        fcpath = readIni(mydir, "Settings", "fcpath", fcpath)
+        keybinds = readIni(mydir, "Settings", "keybinds", keybinds)
+        fccommand = readIni(mydir, "Settings", "commandline", fccommand)
         ToolStripTextBox4.Text = fccommand
         ToolStripTextBox5.Text = keybinds
     End Sub

@@ -4,13 +4,13 @@
 ''' </summary>
 Public Module IniFile
     ''' <summary>
-    ''' Returns the value of key under [section], or "" when the file, the section or the key is
-    ''' absent.
+    ''' Returns the value of key under [section], or absentValue ("" unless given) when the file,
+    ''' the section or the key is absent.
     ''' </summary>
-    Public Function readIni(ByVal folder As String, ByVal section As String, ByVal key As String) As String
+    Public Function readIni(ByVal folder As String, ByVal section As String, ByVal key As String, Optional ByVal absentValue As String = "") As String
         Dim lines As List(Of String) = iniLines(folder)
         Dim keyAt As Integer = findKey(lines, section, key, Nothing)
-        If keyAt = -1 Then Return ""
+        If keyAt = -1 Then Return absentValue
         Return lines(keyAt).Substring(lines(keyAt).IndexOf("=") + 1).Trim
     End Function
     ''' <summary>

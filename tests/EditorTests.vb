@@ -36,7 +36,7 @@ Public Class EditorTests
         Assert.Equal(file.Substring(0, file.Length - editorText.Length).Replace("|", vbCrLf) + "edited", IO.File.ReadAllText(path))
         Assert.True(New IO.FileInfo(path).IsReadOnly)
         Assert.Equal("", MyProject.Forms.Form1.ToolStripTextBox4.Text)
-        Assert.Equal("", readIni(mydir, "Settings", "commandline"))
+        Assert.Equal("", Restart().ToolStripTextBox4.Text)
     End Sub
 
     <Fact>
@@ -48,12 +48,9 @@ Public Class EditorTests
         Assert.Equal("bind", IO.File.ReadAllText(IO.Path.Combine(game, "my.cfg")))
         Assert.Equal("SProfile_load my.cfg", MyProject.Forms.Form1.ToolStripTextBox4.Text)
         Assert.Equal("my.cfg", MyProject.Forms.Form1.ToolStripTextBox5.Text)
-        MyProject.Forms.Form1.Close()
-        keybinds = "keybinds.cfg"
-        fccommand = "SProfile_load keybinds.cfg"
-        MyProject.Forms.Form1.Show()
-        Assert.Equal("SProfile_load my.cfg", MyProject.Forms.Form1.ToolStripTextBox4.Text)
-        Assert.Equal("my.cfg", MyProject.Forms.Form1.ToolStripTextBox5.Text)
+        Dim main As Form1 = Restart()
+        Assert.Equal("SProfile_load my.cfg", main.ToolStripTextBox4.Text)
+        Assert.Equal("my.cfg", main.ToolStripTextBox5.Text)
     End Sub
 
     <Theory>

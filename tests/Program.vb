@@ -14,6 +14,10 @@ Public MustInherit Class ProgramTest
     ''' <summary>Sets the globals as a new start has them, with mydir a new folder.</summary>
     Public Sub New()
         mydir = NewFolder()
+        SetDefaults()
+    End Sub
+
+    Private Shared Sub SetDefaults()
         keybinds = "keybinds.cfg"
         fccommand = "SProfile_load keybinds.cfg"
     End Sub
@@ -35,6 +39,14 @@ Public MustInherit Class ProgramTest
         keybinds = keybindsFile
         MyProject.Forms.Form1.EditKeybindsToolStripMenuItem.PerformClick()
         Return MyProject.Forms.Form4
+    End Function
+
+    ''' <summary>Closes the main window and shows it again as a new start does, with the defaults back.</summary>
+    Protected Shared Function Restart() As Form1
+        MyProject.Forms.Form1.Close()
+        SetDefaults()
+        MyProject.Forms.Form1.Show()
+        Return MyProject.Forms.Form1
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
