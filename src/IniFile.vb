@@ -3,6 +3,7 @@
 ''' with the same encoding as the keybinds files. Section and key names match whatever their case.
 ''' </summary>
 Public Module IniFile
+    Private Const IniName As String = "\Launcher.ini"
     ''' <summary>
     ''' Returns the value of key under [section], or absentValue ("" unless given) when the file,
     ''' the section or the key is absent.
@@ -29,11 +30,11 @@ Public Module IniFile
             lines.Add("[" + section + "]")
             lines.Add(key + "=" + value)
         End If
-        IO.File.WriteAllLines(folder + "\Launcher.ini", lines, System.Text.Encoding.Default)
+        IO.File.WriteAllLines(folder + IniName, lines, System.Text.Encoding.Default)
     End Sub
     Private Function iniLines(ByVal folder As String) As List(Of String)
         Dim lines As New List(Of String)
-        If IO.File.Exists(folder + "\Launcher.ini") Then lines.AddRange(IO.File.ReadAllLines(folder + "\Launcher.ini", System.Text.Encoding.Default))
+        If IO.File.Exists(folder + IniName) Then lines.AddRange(IO.File.ReadAllLines(folder + IniName, System.Text.Encoding.Default))
         Return lines
     End Function
     ''' <summary>
