@@ -86,9 +86,10 @@ Public Class Form4
         Dim attrfiles As IO.FileAttributes
         If keybinds.ToLower = "game.cfg" Then
             ' Sets the attributes to Normal so a read-only or hidden game.cfg can be overwritten;
-            ' the lines after the write set both flags again.
+            ' the lines after the write set both flags again. A game.cfg not yet in fcpath (opened
+            ' from another folder, or new) is simply created.
             attrfiles = IO.FileAttributes.Normal
-            IO.File.SetAttributes(fcpath + "\" + keybinds, attrfiles)
+            If IO.File.Exists(fcpath + "\" + keybinds) Then IO.File.SetAttributes(fcpath + "\" + keybinds, attrfiles)
             Using writer As New StreamWriter(fcpath + "\" + keybinds, False, System.Text.Encoding.Default)
                 writer.Write(txtini + RichTextBox1.Text)
             End Using

@@ -26,9 +26,10 @@ Public Class EditorTests
     <InlineData("a|" & Marker & "|" & MarkerNext & "|bind1|bind2|", "bind1|bind2|")>
     <InlineData("a|b|", "")>
     <InlineData("a|" & Marker & "|other|" & MarkerNext & "|c|", "")>
+    <InlineData("", "")>
     Public Sub GameCfgKeepsTheHeaderUpToTheMarkersAside(ByVal file As String, ByVal editorText As String)
         Dim path As String = IO.Path.Combine(game, "game.cfg")
-        IO.File.WriteAllText(path, file.Replace("|", vbCrLf))
+        If file <> "" Then IO.File.WriteAllText(path, file.Replace("|", vbCrLf))
         Dim editor As Form4 = OpenEditor("game.cfg")
         Assert.Equal(editorText.Replace("|", vbCrLf), editor.RichTextBox1.Text)
         editor.RichTextBox1.Text = "edited"
