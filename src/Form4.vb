@@ -46,13 +46,13 @@ Public Class Form4
                     textLine = objStreamReader.ReadLine()
                     ' Each line is rejoined with CR LF, so the text shown and saved always uses
                     ' Windows line endings whatever the file had.
-                    If inSubsect = 1 Then textb = textb + textLine + ChrW(13) + ChrW(10) Else txtini = txtini + textLine + ChrW(13) + ChrW(10)
+                    If inSubsect = 1 Then textb = textb + textLine + vbCrLf Else txtini = txtini + textLine + vbCrLf
                     ' InStr with CompareMethod.Binary is case-sensitive, so the marker lines must
                     ' match exactly. The inSubsect = 0 test stops later copies of the marker from
                     ' being read as a new split.
                     If InStr(1, textLine, delb(0), CompareMethod.Binary) > 0 And inSubsect = 0 Then
                         textLine = objStreamReader.ReadLine()
-                        txtini = txtini + textLine + ChrW(13) + ChrW(10)
+                        txtini = txtini + textLine + vbCrLf
                         If InStr(1, textLine, delb(1), CompareMethod.Binary) > 0 Then inSubsect = 1
                     End If
                 End While
