@@ -83,13 +83,11 @@ Public Class Form4
     ''' in the ini in mydir and mirrors both into Form1's menu text boxes before closing.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim attrfiles As IO.FileAttributes
         If keybinds.ToLower = "game.cfg" Then
             ' Sets the attributes to Normal so a read-only or hidden game.cfg can be overwritten;
             ' the lines after the write set both flags again. A game.cfg not yet in fcpath (opened
             ' from another folder, or new) is simply created.
-            attrfiles = IO.FileAttributes.Normal
-            If IO.File.Exists(fcpath + "\" + keybinds) Then IO.File.SetAttributes(fcpath + "\" + keybinds, attrfiles)
+            If IO.File.Exists(fcpath + "\" + keybinds) Then IO.File.SetAttributes(fcpath + "\" + keybinds, IO.FileAttributes.Normal)
             Using writer As New StreamWriter(fcpath + "\" + keybinds, False, System.Text.Encoding.Default)
                 writer.Write(txtini + RichTextBox1.Text)
             End Using
@@ -185,7 +183,7 @@ Public Class Form4
         Try
             Dim m As Match
             Dim ms As MatchCollection
-            Dim r As New Regex(pattern.ToString, RegexOptions.IgnoreCase)
+            Dim r As New Regex(pattern, RegexOptions.IgnoreCase)
             ms = r.Matches(RichTextBox.Text)
             With RichTextBox
                 .SelectAll()
@@ -200,7 +198,7 @@ Public Class Form4
                 End With
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
